@@ -35,6 +35,8 @@ Partial Class Form4
         Me.上書き保存SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.名前を付けて保存AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.印刷PToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.印刷プレビューVToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.終了XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ツールTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -84,7 +86,7 @@ Partial Class Form4
         '
         'ファイルFToolStripMenuItem1
         '
-        Me.ファイルFToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新規作成NToolStripMenuItem, Me.開くOToolStripMenuItem, Me.toolStripSeparator, Me.上書き保存SToolStripMenuItem, Me.名前を付けて保存AToolStripMenuItem, Me.toolStripSeparator3, Me.toolStripSeparator4, Me.終了XToolStripMenuItem})
+        Me.ファイルFToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新規作成NToolStripMenuItem, Me.開くOToolStripMenuItem, Me.toolStripSeparator, Me.上書き保存SToolStripMenuItem, Me.名前を付けて保存AToolStripMenuItem, Me.toolStripSeparator3, Me.印刷PToolStripMenuItem1, Me.印刷プレビューVToolStripMenuItem1, Me.toolStripSeparator4, Me.終了XToolStripMenuItem})
         Me.ファイルFToolStripMenuItem1.Name = "ファイルFToolStripMenuItem1"
         Me.ファイルFToolStripMenuItem1.Size = New System.Drawing.Size(66, 20)
         Me.ファイルFToolStripMenuItem1.Text = "ファイル(&F)"
@@ -130,6 +132,18 @@ Partial Class Form4
         '
         Me.toolStripSeparator3.Name = "toolStripSeparator3"
         Me.toolStripSeparator3.Size = New System.Drawing.Size(176, 6)
+        '
+        '印刷PToolStripMenuItem1
+        '
+        Me.印刷PToolStripMenuItem1.Name = "印刷PToolStripMenuItem1"
+        Me.印刷PToolStripMenuItem1.Size = New System.Drawing.Size(179, 22)
+        Me.印刷PToolStripMenuItem1.Text = "印刷(&P)"
+        '
+        '印刷プレビューVToolStripMenuItem1
+        '
+        Me.印刷プレビューVToolStripMenuItem1.Name = "印刷プレビューVToolStripMenuItem1"
+        Me.印刷プレビューVToolStripMenuItem1.Size = New System.Drawing.Size(179, 22)
+        Me.印刷プレビューVToolStripMenuItem1.Text = "印刷プレビュー(&V)"
         '
         'toolStripSeparator4
         '
@@ -228,6 +242,8 @@ Partial Class Form4
     Friend WithEvents 上書き保存SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 名前を付けて保存AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 印刷PToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 印刷プレビューVToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 終了XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ツールTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -49,7 +49,7 @@ Public Class Form4
     End Sub
 
     Public Sub DrawPage(ByVal g As Graphics)
-        Dim i As Integer
+        Dim i As Single
         ' Every coordinate below is in millimetres, so the same call draws the same page on the
         ' panel and on paper.
         g.PageUnit = GraphicsUnit.Millimeter
@@ -141,10 +141,6 @@ Public Class Form4
         Dim lOnePixcelX As Single = lHorzRes / lHorzSize
         Dim lOnePixcelY As Single = lVertRes / lVertSize
 
-        '余白(1/100インチ単位からmmに変換)
-        pMargin.Left = pMargin.Left / lOnePixcelX
-        pMargin.Top = pMargin.Top / lOnePixcelY
-
         Dim lPhysicalWidth As Integer = GetDeviceCaps(hdc, PHYSICALWIDTH)
         Dim lPhysicalHeight As Integer = GetDeviceCaps(hdc, PHYSICALHEIGHT)
 
@@ -156,6 +152,10 @@ Public Class Form4
         ' 余白サイズ
         pMargin.Left = GetDeviceCaps(hdc, PHYSICALOFFSETX)
         pMargin.Top = GetDeviceCaps(hdc, PHYSICALOFFSETY)
+
+        '余白(デバイスのピクセル単位からmmに変換)
+        pMargin.Left = pMargin.Left / lOnePixcelX
+        pMargin.Top = pMargin.Top / lOnePixcelY
 
         pMargin.Right = pMargin.PaperWidth - pMargin.Left - lHorzSize
         pMargin.Bottom = pMargin.PaperHeight - pMargin.Top - lVertSize
@@ -185,7 +185,7 @@ Public Class Form4
         DrawPage(e.Graphics)
     End Sub
 
-    Private Sub 印刷プレビューVToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 印刷プレビューVToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印刷プレビューVToolStripMenuItem1.Click
         ' PrintPreviewDialogのDocumentプロパティにPrintDocumentを指定
         PrintPreviewDialog1.Document = PrintDocument1
 
@@ -196,7 +196,7 @@ Public Class Form4
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
-    Private Sub 印刷PToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 印刷PToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印刷PToolStripMenuItem1.Click
         'PrintDialogのDocumentにPrintDocumentを指定
         PrintDialog1.Document = PrintDocument1
 

@@ -1,4 +1,5 @@
 Imports System.Drawing.Imaging
+Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 Imports WindowsApplication1.My
 
@@ -105,5 +106,17 @@ Public Module Sheet
         For i = 1 To lines.Count - 1
             Assert.InRange(lines(i) - lines(i - 1), pitch - 0.3, pitch + 0.3)
         Next
+    End Sub
+
+    ''' <summary>Prints to a preview and asserts that the page's columns fall every pitch mm.</summary>
+    Public Sub AssertPrintedPitch(ByVal pitch As Double, ByVal document As PrintDocument)
+        Dim preview As New PreviewPrintController
+        Dim dpi As Single
+        document.PrintController = preview
+        AddHandler document.PrintPage, Sub(sender, e) dpi = e.Graphics.DpiX
+        document.Print()
+        Dim page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+        page.SetResolution(dpi, dpi)
+        AssertPitch(pitch, Lines(page, True, 0.2, 1))
     End Sub
 End Module

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Public Class MainWindowTests
     Inherits FormsTest
 
@@ -99,18 +97,6 @@ Public Class MainWindowTests
         Forms.Form2.Close()
         Forms.Form1.Button2.PerformClick()
         AssertPrintedPitch(5, Forms.Form3.PrintDocument1)
-    End Sub
-
-    ''' <summary>Prints to a preview and asserts that the page's columns fall every pitch mm.</summary>
-    Friend Shared Sub AssertPrintedPitch(ByVal pitch As Double, ByVal document As PrintDocument)
-        Dim preview As New PreviewPrintController
-        Dim dpi As Single
-        document.PrintController = preview
-        AddHandler document.PrintPage, Sub(sender, e) dpi = e.Graphics.DpiX
-        document.Print()
-        Dim page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
-        page.SetResolution(dpi, dpi)
-        AssertPitch(pitch, Lines(page, True, 0.2, 1))
     End Sub
 
     <Fact>
