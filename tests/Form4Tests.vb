@@ -13,11 +13,7 @@ Public Class Form4Tests
         OpenForm4()
         Assert.True(IsOpen(Of WindowsApplication1.Form4)())
         Assert.True(Forms.Form1.Visible)
-        Using sheet = Render(AddressOf Forms.Form4.DrawPage)
-            AssertPitch(2.5, Lines(sheet, True, 0.25, 1))
-            AssertPitch(25, Lines(sheet, True, 0.8, 1))
-            AssertPitch(25, Lines(sheet, False, 0.8, 1))
-        End Using
+        AssertQuarterScaleGrid(AddressOf Forms.Form4.DrawPage)
     End Sub
 
     <Fact>

@@ -108,6 +108,15 @@ Public Module Sheet
         Next
     End Sub
 
+    ''' <summary>Asserts a 2.5 mm grid whose lines are solid every 25 mm, across and down.</summary>
+    Public Sub AssertQuarterScaleGrid(ByVal draw As Action(Of Graphics))
+        Using sheet = Render(draw)
+            AssertPitch(2.5, Lines(sheet, True, 0.25, 1))
+            AssertPitch(25, Lines(sheet, True, 0.8, 1))
+            AssertPitch(25, Lines(sheet, False, 0.8, 1))
+        End Using
+    End Sub
+
     ''' <summary>Prints to a preview and asserts that the page's columns fall every pitch mm.</summary>
     Public Sub AssertPrintedPitch(ByVal pitch As Double, ByVal document As PrintDocument)
         Dim preview As New PreviewPrintController

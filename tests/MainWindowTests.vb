@@ -45,13 +45,7 @@ Public Class MainWindowTests
             Assert.Equal(scale.Item2, Forms.Form3.Text)
             ' Without a key only the 1/2 sheet can be printed.
             Assert.Equal(scale.Item3, Forms.Form3.印刷PToolStripMenuItem1.Available)
-            If scale.Item2 = "1/4縮尺グラフ" Then
-                Using sheet = Render(AddressOf Forms.Form3.DrawPage)
-                    AssertPitch(2.5, Lines(sheet, True, 0.25, 1))
-                    AssertPitch(25, Lines(sheet, True, 0.8, 1))
-                    AssertPitch(25, Lines(sheet, False, 0.8, 1))
-                End Using
-            End If
+            If scale.Item2 = "1/4縮尺グラフ" Then AssertQuarterScaleGrid(AddressOf Forms.Form3.DrawPage)
             Forms.Form3.Close()
         Next
     End Sub
