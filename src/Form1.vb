@@ -3,11 +3,8 @@ Public Class Form1
     ' ゲージでグラフ作成: Form2 reads the pitches in mm from Label4 (段) and Label5 (目).
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Form2's loops step by the pitch, so each count must be a number above zero.
-        If Not IsNumeric(TextBox2.Text) OrElse Not IsNumeric(TextBox1.Text) Then
-            MsgBox("目と段に数字を入力してください")
-            Exit Sub
-        End If
-        If CDbl(TextBox2.Text) <= 0 OrElse CDbl(TextBox1.Text) <= 0 Then
+        If Not IsNumeric(TextBox2.Text) OrElse Not IsNumeric(TextBox1.Text) _
+           OrElse CDbl(TextBox2.Text) <= 0 OrElse CDbl(TextBox1.Text) <= 0 Then
             MsgBox("目と段には0より大きい数を入力してください")
             Exit Sub
         End If
