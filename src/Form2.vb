@@ -37,7 +37,7 @@ Public Class Form2
         Dim pen2 As New Pen(Color.FromArgb(col1, col2, col3), 0.3) '0.3mmの実線
         Dim pen3 As New Pen(Color.FromArgb(col1, col2, col3), 0.2) '0.2mmの実線
 
-        g.DrawRectangle(pen2, 0, 3, 210, 297)
+        g.DrawRectangle(pen2, 0, 3, 210, 291)
 
         Dim j As Single
         ' y is the column spacing in mm and must be above zero, or the loop never ends. For y =
@@ -70,6 +70,8 @@ Public Class Form2
 
 
         pen1.Dispose()
+        pen2.Dispose()
+        pen3.Dispose()
         br1.Dispose()
         fnt.Dispose()
     End Sub

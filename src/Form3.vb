@@ -48,7 +48,7 @@ Public Class Form3
         dashPen.DashStyle = DashStyle.Dot
 
         ' The frame starts at y = 3, leaving the top strip for the caption drawn at y = 0.
-        g.DrawRectangle(myPen, 0, 3, 210, 297)
+        g.DrawRectangle(myPen, 0, 3, 210, 291)
 
         Dim i As Single
 
@@ -57,14 +57,14 @@ Public Class Form3
             ' Every tenth line, where i is a multiple of ten squares, is solid with subpen and the
             ' rest are dotted. With ty = 2.5 the solid lines fall at 25, 50, 75 mm.
             If i Mod (ty * 10) = 0 Then
-                g.DrawLine(subpen, i, 3, i, 297)
+                g.DrawLine(subpen, i, 3, i, 294)
             Else
-                g.DrawLine(dashPen, i, 3, i, 297)
+                g.DrawLine(dashPen, i, 3, i, 294)
             End If
         Next
 
         '横線　
-        For i = 3 + ty To 297 - (3 + ty) Step ty
+        For i = 3 + ty To 294 Step ty
             ' Rows start at y = 3, so the offset is removed before testing. With ty = 5 the solid
             ' rows fall at 53 and 103 mm.
             If (i - 3) Mod (ty * 10) = 0 Then
@@ -78,7 +78,10 @@ Public Class Form3
         Dim myFont As New Font("HGP創英角ﾎﾟｯﾌﾟ体", 10, FontStyle.Italic)
         g.DrawString(Me.Text + "★Written by Hana", myFont, myBrush, 140, 0)
         myPen.Dispose()
+        subpen.Dispose()
+        dashPen.Dispose()
         myBrush.Dispose()
+        myFont.Dispose()
     End Sub
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Call DrawPage(e.Graphics)

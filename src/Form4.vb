@@ -63,19 +63,19 @@ Public Class Form4
         p10.DashStyle = System.Drawing.Drawing2D.DashStyle.Dot
 
         ' The frame starts 3 mm down to leave room for the title text, so its bottom edge lies at
-        ' 300 mm.
-        g.DrawRectangle(p, 0, 3, 210, 297)
+        ' 294 mm, 3 mm above the foot of the A4 sheet.
+        g.DrawRectangle(p, 0, 3, 210, 291)
 
         For i = ty To 210 - ty Step ty
             ' Every tenth line, where the offset is a multiple of ty * 10, is solid; the rest are
             ' dotted.
             If i Mod (ty * 10) = 0 Then
-                g.DrawLine(p1, i, 3, i, 297)
+                g.DrawLine(p1, i, 3, i, 294)
             Else
-                g.DrawLine(p10, i, 3, i, 297)
+                g.DrawLine(p10, i, 3, i, 294)
             End If
         Next
-        For i = 3 + ty To 297 - (3 + ty) Step ty
+        For i = 3 + ty To 294 Step ty
             ' Rows are measured from the top of the frame at 3 mm, not from the page edge.
             If (i - 3) Mod (ty * 10) = 0 Then
                 g.DrawLine(p1, 0, i, 210, i)
@@ -92,7 +92,10 @@ Public Class Form4
 
         g.DrawString("1/4縮尺★Written by Melrolia", f, br, 150, 0)
         p.Dispose()
+        p1.Dispose()
+        p10.Dispose()
         br.Dispose()
+        f.Dispose()
     End Sub
 
 
