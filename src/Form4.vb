@@ -29,7 +29,7 @@ Public Class Form4
     <DllImport("gdi32.dll", CharSet:=CharSet.Auto)> _
     Private Shared Function GetDeviceCaps(ByVal Phdc As IntPtr, ByVal cIndex As Integer) As Integer
     End Function 'GetDeviceCaps
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each component must stay within 0 to 255 or Color.FromArgb throws when the page is
         ' drawn.
         col1 = 103
