@@ -12,11 +12,9 @@ Public Class Form2
         ' The label text must be numeric or this conversion throws.
         t = Form1.Label4.Text
         ' Keeps two decimals, so 3.14159 becomes 3.14.
-        Dim d1 As Double = System.Math.Round(t, 2)
-        t = d1 '小数点第2位までで四捨五入',section [R] 段数
+        t = System.Math.Round(t, 2) '小数点第2位までで四捨五入',section [R] 段数
         y = Form1.Label5.Text
-        Dim d2 As Double = System.Math.Round(y, 2)
-        y = d2 '小数点第2位までで四捨五入',stitch [s] 目数
+        y = System.Math.Round(y, 2) '小数点第2位までで四捨五入',stitch [s] 目数
         Text = "ゲージ：" & Form1.TextBox2.Text & "目（S）" _
              & "/" & Form1.TextBox1.Text & "段（R）"
         ' Printing is offered only when LabelKey has text.
