@@ -1,7 +1,6 @@
 Public Class Form2
     Dim col1, col2, col3 As Integer
     Dim g As Graphics
-    Dim pen As Pen
     Dim t As Single '段数＝R
     Dim y As Single '目数＝S
 
@@ -26,11 +25,7 @@ Public Class Form2
         Dim br1 As Brush
         ' All coordinates and pen widths below are in millimetres; 210 × 297 is the A4 sheet.
         g.PageUnit = GraphicsUnit.Millimeter
-        pen = New Pen(Color.FromArgb(col1, col2, col3), 0.1)
-        '0.1mmの点線
-        Dim pen1 As Pen = pen
-        ' pen1 is the same object as the field pen, so this dot style and the Dispose below also
-        ' apply to pen.
+        Dim pen1 As New Pen(Color.FromArgb(col1, col2, col3), 0.1) '0.1mmの点線
         pen1.DashStyle = Drawing2D.DashStyle.Dot
         Dim pen2 As New Pen(Color.FromArgb(col1, col2, col3), 0.3) '0.3mmの実線
         Dim pen3 As New Pen(Color.FromArgb(col1, col2, col3), 0.2) '0.2mmの実線
