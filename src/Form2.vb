@@ -1,19 +1,19 @@
 Public Class Form2
     Dim col1, col2, col3 As Integer
     Dim g As Graphics
-    Dim t As Single '段数＝R
-    Dim y As Single '目数＝S
+    Dim rowPitch As Single '段数＝R
+    Dim stitchPitch As Single '目数＝S
 
     Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         col1 = 103
         col2 = 103
         col3 = 103
         ' The label text must be numeric or this conversion throws.
-        t = Form1.Label4.Text
+        rowPitch = Form1.Label4.Text
         ' Keeps two decimals, so 3.14159 becomes 3.14.
-        t = System.Math.Round(t, 2) '小数点第2位までで四捨五入',section [R] 段数
-        y = Form1.Label5.Text
-        y = System.Math.Round(y, 2) '小数点第2位までで四捨五入',stitch [s] 目数
+        rowPitch = System.Math.Round(rowPitch, 2) '小数点第2位までで四捨五入',section [R] 段数
+        stitchPitch = Form1.Label5.Text
+        stitchPitch = System.Math.Round(stitchPitch, 2) '小数点第2位までで四捨五入',stitch [s] 目数
         Text = "ゲージ：" & Form1.TextBox2.Text & "目（S）" _
              & "/" & Form1.TextBox1.Text & "段（R）"
         ' Printing is offered only when LabelKey has text.
@@ -33,9 +33,9 @@ Public Class Form2
         g.DrawRectangle(pen2, 0, 3, 210, 291)
 
         Dim j As Single
-        ' y is the column spacing in mm and must be above zero, or the loop never ends. For y =
-        ' 2.5, lines fall at 2.5, 5, … 210, 84 in all.
-        For j = y To 210 Step y
+        ' stitchPitch is the column spacing in mm and must be above zero, or the loop never ends.
+        ' For stitchPitch = 2.5, lines fall at 2.5, 5, … 210, 84 in all.
+        For j = stitchPitch To 210 Step stitchPitch
             g.DrawLine(pen1, j, 3, j, 294)
         Next j
 
@@ -45,9 +45,9 @@ Public Class Form2
         Next j
 
         Dim i As Single '段数
-        ' Rows start at 3 mm, below the caption at the top; t is the row spacing in mm and must be
-        ' above zero.
-        For i = 3 To 294 Step t
+        ' Rows start at 3 mm, below the caption at the top; rowPitch is the row spacing in mm and
+        ' must be above zero.
+        For i = 3 To 294 Step rowPitch
             g.DrawLine(pen1, 0, i, 210, i)
         Next i
 
